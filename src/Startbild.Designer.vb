@@ -164,7 +164,6 @@ Partial Class Startbild
         '
         'ToolTip1
         '
-        Me.ToolTip1.BackColor = System.Drawing.Color.Transparent
         Me.ToolTip1.IsBalloon = True
         '
         'PictureBox1
