@@ -219,8 +219,8 @@ Module Module1
         ' record 1 and no rows from the previous save are left behind. If an error stops the
         ' write, the file keeps only the rows written so far.
         If art = 2 Then
-            If My.Computer.FileSystem.FileExists(PFAD1 & "\Twlog.twa") Then
-                Kill(PFAD1 & "\Twlog.twa")
+            If My.Computer.FileSystem.FileExists(PFAD1 & "\twlog.twa") Then
+                Kill(PFAD1 & "\twlog.twa")
             End If
         End If
 

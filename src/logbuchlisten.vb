@@ -166,10 +166,11 @@ Public Class logbuchlisten
         Dim vorsicht As MsgBoxResult = MsgBox("Soll das Logbuch wirklich gelöscht werden ?", MsgBoxStyle.Critical + _
                MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Logbuch löschen")
         If vorsicht = MsgBoxResult.Yes Then
-            ' Only the file is removed; this handler leaves the rows in MGLListe as they are.
-            If My.Computer.FileSystem.FileExists(PFAD1 & "\Twlog.twa") Then
-                Kill(PFAD1 & "\Twlog.twa")
+            ' The rows go with the file, so a later save of MGLListe writes none of them back.
+            If My.Computer.FileSystem.FileExists(PFAD1 & "\twlog.twa") Then
+                Kill(PFAD1 & "\twlog.twa")
             End If
+            MGLListe.Rows.Clear()
         End If
         Exit Sub
 fehleranalyse:
