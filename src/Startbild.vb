@@ -49,7 +49,6 @@ Public Class Startbild
             ' stored values before it runs.
             aktspeichern(1)
             prüfungcode()
-            DEMO = 0
         End If
 
         Dim stToolTip As System.Windows.Forms.ToolTip
@@ -109,7 +108,7 @@ Fehlerbehandlung:
         End If
 
         ' A code shorter than 12 characters makes Mid return "" and Asc raise an error. Execution
-        ' then ends in Fehlerbehandlung with Label1, DEMO and save.twa untouched.
+        ' then goes on at Fehlerbehandlung, where a wrong code ends as well.
         STELLE1 = 1
         Do
             ZAHLTOTAL = ZAHLTOTAL + Asc(Mid(AKTIVIERUNGSCODE, STELLE1, 1))
@@ -136,22 +135,17 @@ Fehlerbehandlung:
 
             Exit Sub
         End If
-        ' This is reached only when the check above failed. A failed check deletes save.twa, so
-        ' the next start takes the demo path.
-        If BUCHSTABCODE = TXT = False Or NUMM = 1 Then
-            DEMO = 1 '' bei fehleingabe aktcod 1
-            ACTCODE = 1
-            Label1.Text = "Version 20240220" _
-             & vbCrLf & "Freeware/Demo" _
-              & vbCrLf & "Fehlerhafter Aktivierungscode."
-            If My.Computer.FileSystem.FileExists(PFAD1 & "\save.twa") = True Then
-                Kill(PFAD1 & "\save.twa")
-            End If
-
-        End If
-        Exit Sub
-
+        ' This is reached only when the check above failed or the code could not be checked. A
+        ' failed check deletes save.twa, so the next start takes the demo path.
 Fehlerbehandlung:
+        DEMO = 1 '' bei fehleingabe aktcod 1
+        ACTCODE = 1
+        Label1.Text = VERSION _
+         & vbCrLf & "Freeware/Demo" _
+          & vbCrLf & "Fehlerhafter Aktivierungscode."
+        If My.Computer.FileSystem.FileExists(PFAD1 & "\save.twa") = True Then
+            Kill(PFAD1 & "\save.twa")
+        End If
     End Sub
 
     Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -17,4 +17,38 @@ Public Class StartbildTests
         Assert.Equal(Color.Gold, Forms.Startbild.Button3.BackColor)
         Assert.Equal("3", File.ReadAllText("benutzer.txt").Trim())
     End Sub
+
+    <Fact>
+    Sub Job4_Aktivierung_mit_falschem_Code_schreibt_kein_save_twa()
+        NeuerOrdner()
+        Forms.Startbild.Show()
+        Klick(Forms.Startbild.Label1)
+        Dim fenster = Forms.Aktivierung
+        Assert.True(fenster.Visible)
+        fenster.Lizenzvorname.Text = "Max" : fenster.Lizenznachname.Text = "Mustermann"
+        fenster.TextBox1.Text = "AB12" : fenster.TextBox2.Text = "CD34" : fenster.TextBox3.Text = "EF56" : fenster.TextBox4.Text = "XXXX"
+        fenster.aktivieren.PerformClick()
+        Assert.Equal("Aktivierungscode oder Vereinsname wurde nicht richtig eingegeben.", fenster.Hinweise.Text)
+        Assert.False(File.Exists("save.twa"))
+        Assert.Equal(1, DEMO)
+        fenster.Neu.PerformClick()
+        Assert.Equal("", fenster.Lizenzvorname.Text & fenster.Lizenznachname.Text & fenster.TextBox1.Text & fenster.TextBox4.Text & fenster.Hinweise.Text)
+        fenster.Zurück.PerformClick()
+        Assert.False(fenster.Visible)
+        Assert.True(Forms.Startbild.Visible)
+    End Sub
+
+    ''' <summary>A stored code that fails the check, and one too short to be checked at all.</summary>
+    <Theory>
+    <InlineData("ABCDEFGHIJKLMNOP")>
+    <InlineData("AB")>
+    Sub Job4_Start_mit_ungültigem_save_twa_läuft_als_Demo(code As String)
+        NeuerOrdner()
+        LIZVOR = "Max" : LIZNACH = "Mustermann" : AKTIVIERUNGSCODE = code
+        aktspeichern(2)
+        Forms.Startbild.Show()
+        Assert.Equal(1, DEMO)
+        Assert.False(File.Exists("save.twa"))
+        Assert.Equal(VERSION & vbCrLf & "Freeware/Demo" & vbCrLf & "Fehlerhafter Aktivierungscode.", Forms.Startbild.Label1.Text)
+    End Sub
 End Class
