@@ -315,6 +315,9 @@ PROZEND:
         If My.Computer.FileSystem.FileExists(PFAD1 & "/checklevel.csv") Then
             System.IO.File.Delete(PFAD1 & "/checklevelv.csv")
         End If
+        If My.Computer.FileSystem.FileExists(PFAD1 & "/hdini.csv") Then
+            System.IO.File.Delete(PFAD1 & "/hdiniv.csv")
+        End If
         If My.Computer.FileSystem.FileExists(PFAD1 & "/ktdbini.dat") Then
             System.IO.File.Delete(PFAD1 & "/ktdbiniv.dat")
         End If

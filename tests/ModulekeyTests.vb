@@ -1,0 +1,27 @@
+Public Class ModulekeyTests
+
+    Private Function Dateien() As String
+        Return String.Join(",", Directory.GetFiles(".").Select(Function(d) Path.GetFileName(d)).OrderBy(Function(d) d, StringComparer.Ordinal))
+    End Function
+
+    ''' <summary>Ende stores the data files encrypted; the next start brings them back, also after a shorter hdini.csv.</summary>
+    <Fact>
+    Sub Job5_Ende_verschlüsselt_und_Start_stellt_die_Dateien_wieder_her()
+        NeuerOrdner()
+        File.WriteAllText("benutzer.txt", " 2 " & vbCrLf)
+        Tauchgang("ANNA", "03.02.2024", 120)
+        For Each hdini In {"TAUCHERIN MIT LANGEM NAMEN, 9, 5, 3, 2, 3, 0, 1, 0", "BO, 1, 0, 0, 0, 0, 1, 0, 0"}
+            File.WriteAllText("hdini.csv", hdini & vbCrLf)
+            Dim vorher = {File.ReadAllBytes("benutzer.txt"), File.ReadAllBytes("hdini.csv"), File.ReadAllBytes("twlog.twa")}
+
+            MODULEKEY.BUCHSTABE = "Q"
+            MODULEKEY.Standardschluessel()
+            Assert.Equal("benutzerv.txt,hdiniv.csv,twlogv.twa", Dateien())
+
+            MODULEKEY.BUCHSTABE = "R"
+            MODULEKEY.Standardschluessel()
+            Assert.Equal("benutzer.txt,hdini.csv,twlog.twa", Dateien())
+            Assert.Equal(vorher, {File.ReadAllBytes("benutzer.txt"), File.ReadAllBytes("hdini.csv"), File.ReadAllBytes("twlog.twa")})
+        Next
+    End Sub
+End Class
