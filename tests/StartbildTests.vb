@@ -51,4 +51,20 @@ Public Class StartbildTests
         Assert.False(File.Exists("save.twa"))
         Assert.Equal(VERSION & vbCrLf & "Freeware/Demo" & vbCrLf & "Fehlerhafter Aktivierungscode.", Forms.Startbild.Label1.Text)
     End Sub
+
+    <Fact>
+    Sub Job2_Sprache_gilt_auf_dem_Startbild_und_in_den_nächsten_Fenstern()
+        NeuerOrdner()
+        Forms.Startbild.Show()
+        Klick(Forms.Startbild.GB)
+        Assert.Equal("End View Language", String.Join(" ", Forms.Startbild.Endebutton.Text, Forms.Startbild.GRÖSSEBUTTON.Text, Forms.Startbild.Sprache.Text))
+        Forms.Startbild.Startbutton.PerformClick()
+        Assert.Equal("Your logbook", Forms.Equipment.Logbuch.Text)
+        Forms.Equipment.Ausbildungsstand.PerformClick()
+        Assert.Equal("BEGINNER", Forms.Ausbildung.Label2.Text)
+        Klick(Forms.Equipment.WoInfo)
+        Assert.StartsWith("This diving area", Forms.INFOFORM.Label2.Text)
+        Forms.Equipment.Logbuch.PerformClick()
+        Assert.Equal("Delete logbook", Forms.logbuchlisten.Head2.Text)
+    End Sub
 End Class
