@@ -12,7 +12,7 @@ Module Hilfe
 
     ''' <summary>
     ''' Closes every default form and makes an empty working folder the current one. GRÖSSEANZEIGE
-    ''' goes first: a Startbild shown with it at 1 restarts the whole process.
+    ''' is cleared before and after: a Startbild shown with it at 1 restarts the whole process.
     ''' </summary>
     Function NeuerOrdner() As String
         GRÖSSEANZEIGE = 0 : DEZFORM = 0 : SPR = 0 : DEMO = 0 : SORTIERRICHTUNG = 0 : INFOEWO = 0 : TONAN = 0
