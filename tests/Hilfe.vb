@@ -14,7 +14,7 @@ Module Hilfe
     ''' Closes every default form and makes an empty working folder the current one. GRÖSSEANZEIGE
     ''' is cleared before and after: a Startbild shown with it at 1 restarts the whole process.
     ''' </summary>
-    Function NeuerOrdner() As String
+    Sub NeuerOrdner()
         GRÖSSEANZEIGE = 0 : DEZFORM = 0 : SPR = 0 : DEMO = 0 : SORTIERRICHTUNG = 0 : INFOEWO = 0 : TONAN = 0
         With Forms
             .Aktivierung = Nothing : .Ausbildung = Nothing : .cydeviainfo = Nothing : .Equipment = Nothing
@@ -24,8 +24,7 @@ Module Hilfe
         Dim ordner As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(ordner)
         ChDir(ordner)
-        Return ordner
-    End Function
+    End Sub
 
     ''' <summary>Raises an event through the control's own On… method, as the mouse or focus does.</summary>
     Sub Auslösen(ziel As Object, methode As String, e As EventArgs)
