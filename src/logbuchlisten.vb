@@ -171,6 +171,7 @@ Public Class logbuchlisten
                 Kill(PFAD1 & "\twlog.twa")
             End If
             MGLListe.Rows.Clear()
+            Head4.Text = "Summe:" & Str(MGLListe.RowCount)
         End If
         Exit Sub
 fehleranalyse:

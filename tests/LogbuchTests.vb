@@ -57,6 +57,7 @@ Public Class LogbuchTests
         logbuch.Head2.PerformClick()
         Assert.False(File.Exists("twlog.twa"))
         Assert.Equal(0, logbuch.MGLListe.RowCount)
+        Assert.Equal("Summe: 0", logbuch.Head4.Text)
         Antworte(DialogResult.No)
         logbuch.Head3.PerformClick()
         Assert.Equal(0, New FileInfo("twlog.twa").Length)
