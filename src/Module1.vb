@@ -253,6 +253,8 @@ Module Module1
                     ' column, so that plain text order matches date order.
                     datumsort = Right(ggg, 4) & Mid(ggg, 4, 2) & Left(ggg, 2)
                     logbuchlisten.MGLListe.Rows.Add(Trim(logsatz.logname), logsatz.logdatum, Trim(logsatz.logwo), Trim(logsatz.loganzug), Trim(logsatz.logflasche), aaa, P1, SW4, SW3, Trim(logsatz.loggefahr1), datumsort)
+                    ' The row keeps its whole record for the fields it does not show.
+                    logbuchlisten.MGLListe.Rows(logbuchlisten.MGLListe.RowCount - 1).Tag = logsatz
                 Loop While w1 < anzahl
                 gesamt = logbuchlisten.MGLListe.RowCount
                 FileClose(w)
@@ -262,6 +264,8 @@ Module Module1
                 w = FreeFile()
                 FileOpen(w, "twlog.twa", OpenMode.Random, , , Len(logsatz))
                 For va = 0 To gesamt - 1
+                    ' Deco, second hazard and depth come from the row's own record.
+                    logsatz = logbuchlisten.MGLListe.Rows(va).Tag
                     ' An empty cell with no value fails on ToString and jumps to HERBERT.
                     logsatz.logname = logbuchlisten.MGLListe.Item(0, va).Value.ToString
                     logsatz.logdatum = logbuchlisten.MGLListe.Item(1, va).Value.ToString

@@ -57,7 +57,7 @@ Module Hilfe
     Sub Tauchgang(name As String, datum As String, punkte As Integer)
         Dim satz As logsatzx
         satz.logname = name : satz.logdatum = datum : satz.logpunkte = CStr(punkte)
-        satz.logwo = "Karibik" : satz.loganzug = "Nasstauchanzug" : satz.logflasche = "10" : satz.logblei = "3"
+        satz.logdeco = "Deko " & name : satz.logwo = "Karibik" : satz.loganzug = "Nasstauchanzug" : satz.logflasche = "10" : satz.logblei = "3"
         satz.logfinimeter = "80" : satz.logminuten = "35" : satz.loggefahr1 = "keine"
         Dim nr As Integer = FreeFile()
         FileOpen(nr, "twlog.twa", OpenMode.Random, , , Len(satz))

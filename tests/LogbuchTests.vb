@@ -46,6 +46,8 @@ Public Class LogbuchTests
         Dim inhalt As String = File.ReadAllText("twlog.twa")
         Assert.Equal(500, inhalt.Length)
         Assert.StartsWith("ANNA", inhalt)
+        ' Each record keeps the fields the grid does not show, such as its decompression note.
+        Assert.Contains("Deko ANNA", inhalt.Substring(0, 250))
         Assert.Contains("CARL", inhalt)
         Assert.DoesNotContain("BERT", inhalt)
     End Sub
