@@ -131,6 +131,7 @@ fehler:
 
     Public Sub verstarten()
         On Error GoTo fehler
+        datensatzclub = ""
 
         Dim fi As New FileInfo(ENTFILENAME)
         Dim flen As Long = fi.Length
@@ -145,10 +146,13 @@ fehler:
         Exit Sub
 fehler:
         FileClose()
+        ' Nothing read is nothing to encrypt: ENCRYPT stops and writes no twin.
+        datensatzclub = Nothing
     End Sub
 
     Public Sub entstarten()
         On Error GoTo fehler
+        datensatzclubVER = ""
 
         Dim fi As New FileInfo(VERFILENAME)
         Dim flen As Long = fi.Length
@@ -164,11 +168,16 @@ fehler:
         Exit Sub
 fehler:
         FileClose()
-
+        datensatzclubVER = Nothing
     End Sub
 
     Public Sub ENCRYPT()
         On Error GoTo fehler
+        ' The old twin goes first: a new one is written whole, and a failed one leaves none, so
+        ' entfernenVdaten keeps the plain file.
+        If My.Computer.FileSystem.FileExists(VERFILENAME) Then
+            Kill(VERFILENAME)
+        End If
         verstarten()
 
         Dim objCSPP As RijndaelManaged
@@ -238,7 +247,7 @@ fehler:
         entschlüsseltspeichern()
         Exit Sub
 fehler:
-        objCStream.Close()
+        If objCStream IsNot Nothing Then objCStream.Close()
         objCSProvider.Clear()
 
 

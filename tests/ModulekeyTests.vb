@@ -24,4 +24,31 @@ Public Class ModulekeyTests
             Assert.Equal(vorher, {File.ReadAllBytes("benutzer.txt"), File.ReadAllBytes("hdini.csv"), File.ReadAllBytes("twlog.twa")})
         Next
     End Sub
+
+    ''' <summary>
+    ''' A demo run keeps the old twins beside fresh files: a shorter hdini.csv, locked at the first
+    ''' Ende, and an emptied logbook; at the next start one twin is not Base64.
+    ''' </summary>
+    <Fact>
+    Sub Job5_Leere_gesperrte_und_kaputte_Dateien_vermischen_nichts()
+        NeuerOrdner()
+        File.WriteAllText("hdini.csv", "TAUCHERIN MIT LANGEM NAMEN, 9, 5, 3, 2, 3, 0, 1, 0" & vbCrLf)
+        MODULEKEY.BUCHSTABE = "Q"
+        MODULEKEY.Standardschluessel()
+        File.WriteAllText("hdini.csv", "BO, 1, 0, 0, 0, 0, 1, 0, 0" & vbCrLf)
+        File.WriteAllText("benutzer.txt", " 3 " & vbCrLf)
+        File.WriteAllText("twlog.twa", "")
+        Using sperre As New FileStream("hdini.csv", FileMode.Open, FileAccess.Read, FileShare.None)
+            MODULEKEY.Standardschluessel()
+        End Using
+        Assert.Equal("benutzerv.txt,hdini.csv,twlogv.twa", Dateien())
+        MODULEKEY.Standardschluessel()
+
+        File.WriteAllText("checklevelv.csv", "kein Base64")
+        MODULEKEY.BUCHSTABE = "R"
+        MODULEKEY.Standardschluessel()
+        Assert.Equal({" 3 " & vbCrLf, "BO, 1, 0, 0, 0, 0, 1, 0, 0" & vbCrLf}, {File.ReadAllText("benutzer.txt"), File.ReadAllText("hdini.csv")})
+        ' The emptied logbook comes back as no file, not with another file's text.
+        Assert.False(File.Exists("twlog.twa"))
+    End Sub
 End Class
