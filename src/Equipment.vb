@@ -351,7 +351,7 @@ FEHLER:
 
                 Label14.Text = "Descente/Poussée kg"
                 Abtauchen.Text = "Plongée"
-                KGAB = "Poussée / kg"
+                KGAB = "Descente / kg"
                 KGAUF = "poussée / kg"
                 QUALI10 = "Débutant"
                 QUALI11 = "40 litres / min"
@@ -906,9 +906,9 @@ FEHLER:
             Dim DER_TON As String
             Dim ABR As String
 
-            ' The name must hold no comma, since Equipment_Load splits this line on commas and
-            ' every later field would shift.
-            DER_NAME = Trim(UCase(Text1.Text))
+            ' Commas are dropped from the name, since Equipment_Load and twani.exe split these lines
+            ' on commas and every later field would shift.
+            DER_NAME = Replace(Trim(UCase(Text1.Text)), ",", "")
             DER_ANZUG = Str(Combo1.SelectedIndex)
             DIE_FLASCHE = Str(Combo2.SelectedIndex)
             DAS_BLEI = Str(Combo3.SelectedIndex)
@@ -967,9 +967,9 @@ FEHLER:
             DASAMV = Str(AMV)
             SS = Str(ABR)
             ' These values are the globals as left by the last selection events, not re-read from
-            ' the controls; only the name is taken from Text1 again. DASWO is a code from 6 to 11,
-            ' not the list index.
-            Print(Module1.VVV, DIE_Form & "," & Trim(UCase(Text1.Text)) & "," & DIE_TonAn & "," & KOERPER & "," & NEO & "," & FLASCH & "," & DASWO & "," & BLEI2 & "," & LAMP & "," & DASAMV & "," & SS)
+            ' the controls; only the name is taken from Text1 again, as DER_NAME. DASWO is a code
+            ' from 6 to 11, not the list index.
+            Print(Module1.VVV, DIE_Form & "," & DER_NAME & "," & DIE_TonAn & "," & KOERPER & "," & NEO & "," & FLASCH & "," & DASWO & "," & BLEI2 & "," & LAMP & "," & DASAMV & "," & SS)
 
             FileClose(Module1.VVV)
             ' Shell returns at once without waiting, and this form stays open.

@@ -72,6 +72,7 @@ Fehlerbehandlung:
         Dim key3 As Microsoft.Win32.RegistryKey
         key3 = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers")
         key3.SetValue(DORRITIAREGISTRY, "WINXPSP3")
+        key3.Close()
         Process.Start("Dorritia.exe")
 
     End Sub
@@ -235,8 +236,12 @@ Fehlerbehandlung:
 
     Private Sub formanpassen()
         ' Every case below sets GRÖSSEANZEIGE to 1. So once a size has been applied, each later
-        ' call hides this form and restarts the application.
+        ' call writes the chosen size, hides this form and restarts the application.
         If GRÖSSEANZEIGE = 1 Then
+            VVV = FreeFile()
+            FileOpen(VVV, PFAD1 & "/benutzer.txt", OpenMode.Output)
+            Print(VVV, DEZFORM)
+            FileClose(VVV)
             Me.Hide()
             Application.Restart()
         End If
