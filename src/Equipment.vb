@@ -444,7 +444,7 @@ FEHLER:
     End Sub
 
 
-    Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Beenden.Click
+    Private Sub Beenden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Beenden.Click
 
         Ausbildung.Close()
 
@@ -530,7 +530,7 @@ FEHLER:
 
 
         ' LAMPE is 1 only for the text "JA", so these literals must match the check in
-        ' ComboBox1_SelectedIndexChanged.
+        ' Combo6_SelectedIndexChanged.
         Combo6.Items.Add("JA")
         Combo6.Items.Add("NEIN")
 
@@ -830,7 +830,7 @@ FEHLER:
         e.Handled = True
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo6.SelectedIndexChanged
+    Private Sub Combo6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo6.SelectedIndexChanged
 
         If Trim(Combo6.Text) = "JA" Then
             LAMPE = 1
@@ -839,7 +839,7 @@ FEHLER:
         End If
     End Sub
 
-    Private Sub Combobox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Combo6.KeyPress
+    Private Sub Combo6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Combo6.KeyPress
         e.Handled = True
     End Sub
 
@@ -1004,7 +1004,7 @@ FEHLER:
 
     End Sub
 
-    Private Sub Label16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WoInfo.Click
+    Private Sub WoInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WoInfo.Click
         INFOFORM.Show()
     End Sub
 

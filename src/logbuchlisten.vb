@@ -157,7 +157,7 @@ Public Class logbuchlisten
         mgllistenbearbeiten(1)
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Head2.Click
+    Private Sub Head2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Head2.Click
         ' The handler label is empty, so any error in the dialog or the delete ends the click
         ' without a message.
         On Error GoTo fehleranalyse
@@ -177,7 +177,7 @@ Public Class logbuchlisten
 fehleranalyse:
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Head3.Click
+    Private Sub Head3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Head3.Click
         Dim vorsicht As MsgBoxResult = MsgBox("Sollen die selektierten Tauchgänge wirklich gelöscht werden?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Tauchgänge löschen")
         If vorsicht = MsgBoxResult.Yes Then
             ' Walks the selection from the end because each RemoveAt also drops that row from
