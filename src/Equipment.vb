@@ -41,15 +41,6 @@ Public Class Equipment
         Dim MyArray() As String
         MyArray = Split(Zeile, ",", , CompareMethod.Binary)
 
-        Dim Text As String
-        Dim Anzug As String
-        Dim FlascheText As String
-        Dim BleiText As String
-        Dim WohinL As String
-        Dim WoTauchenText As String
-        Dim TonanText As String
-        Dim Level As String
-
         Dim I As Integer
         ' Field n restores the control whose index Abtauchen_Click writes at position n. Field 8
         ' (language) is written but not read here, so the loop leaves at Case 8. A line with fewer
@@ -57,41 +48,33 @@ Public Class Equipment
         For I = 0 To 9
             Select Case I
                 Case 0
-                    Text = MyArray(I)
-                    Text1.Text = Text
+                    Text1.Text = MyArray(I)
 
                 Case 1
 
-                    Anzug = MyArray(I)
                     ' Val ignores the leading space that Str adds on save, so " 3" gives 3. A
                     ' stored -1 clears the selection.
-                    Combo1.SelectedIndex = Val(Anzug)
+                    Combo1.SelectedIndex = Val(MyArray(I))
 
                 Case 2
 
-                    FlascheText = MyArray(I)
-                    Combo2.SelectedIndex = Val(FlascheText)
+                    Combo2.SelectedIndex = Val(MyArray(I))
 
                 Case 3
-                    BleiText = MyArray(I)
-                    Combo3.SelectedIndex = Val(BleiText)
+                    Combo3.SelectedIndex = Val(MyArray(I))
 
                 Case 4
-                    WoTauchenText = MyArray(I)
-                    Combo4.SelectedIndex = Val(WoTauchenText)
-                    INFOEWO = Val(WoTauchenText)
+                    Combo4.SelectedIndex = Val(MyArray(I))
+                    INFOEWO = Val(MyArray(I))
 
                 Case 5
-                    WohinL = MyArray(I)
-                    Combo5.SelectedIndex = Val(WohinL)
+                    Combo5.SelectedIndex = Val(MyArray(I))
 
                 Case 6
-                    Level = MyArray(I)
-                    Combo6.SelectedIndex = Val(Level)
+                    Combo6.SelectedIndex = Val(MyArray(I))
 
                 Case 7
-                    TonanText = MyArray(I)
-                    TONAN = Val(TonanText)
+                    TONAN = Val(MyArray(I))
                     ' Any value other than 1 counts as off. Setting Checked here raises no Click,
                     ' so Label16 keeps its text until the player clicks a button.
                     If TONAN = 1 Then
@@ -895,35 +878,33 @@ FEHLER:
 
 
             Dim DER_NAME As String
+            Dim DAS_GEWICHT As String
             Dim DER_ANZUG As String
             Dim DIE_FLASCHE As String
+            Dim DAS_GEBIET As String
             Dim DAS_BLEI As String
-            ' This local hides the module-level WOTAUCHEN set in Combo4_SelectedIndexChanged; only
-            ' the string built here is written.
-            Dim WOTAUCHEN As String
-            Dim WOHINL As String
-            Dim LEVEL As String
+            Dim DIE_LAMPE As String
             Dim DER_TON As String
-            Dim ABR As String
+            Dim DIE_SPRACHE As String
 
             ' Commas are dropped from the name, since Equipment_Load and twani.exe split these lines
             ' on commas and every later field would shift.
             DER_NAME = Replace(Trim(UCase(Text1.Text)), ",", "")
-            DER_ANZUG = Str(Combo1.SelectedIndex)
-            DIE_FLASCHE = Str(Combo2.SelectedIndex)
-            DAS_BLEI = Str(Combo3.SelectedIndex)
+            DAS_GEWICHT = Str(Combo1.SelectedIndex)
+            DER_ANZUG = Str(Combo2.SelectedIndex)
+            DIE_FLASCHE = Str(Combo3.SelectedIndex)
 
-            WOTAUCHEN = Str(Combo4.SelectedIndex)
-            WOHINL = Str(Combo5.SelectedIndex)
-            LEVEL = Str(Combo6.SelectedIndex)
+            DAS_GEBIET = Str(Combo4.SelectedIndex)
+            DAS_BLEI = Str(Combo5.SelectedIndex)
+            DIE_LAMPE = Str(Combo6.SelectedIndex)
             DER_TON = Str(TONAN)
-            ABR = Str(SPR)
+            DIE_SPRACHE = Str(SPR)
             ' Demo mode forces site index 0 here and code 7 in checklevel.csv; both name the first
             ' site.
-            If DEMO = 1 Then WOTAUCHEN = "0"
+            If DEMO = 1 Then DAS_GEBIET = "0"
 
             ' The field order must match the Case order in Equipment_Load.
-            Print(VVV, DER_NAME & "," & DER_ANZUG & "," & DIE_FLASCHE & "," & DAS_BLEI & "," & WOTAUCHEN & "," & WOHINL & "," & LEVEL & "," & DER_TON & "," & ABR)
+            Print(VVV, DER_NAME & "," & DAS_GEWICHT & "," & DER_ANZUG & "," & DIE_FLASCHE & "," & DAS_GEBIET & "," & DAS_BLEI & "," & DIE_LAMPE & "," & DER_TON & "," & DIE_SPRACHE)
             FileClose(VVV)
 
             Dim VVV3 As Integer = FreeFile()
@@ -946,7 +927,6 @@ FEHLER:
             Dim DASWO As String
             Dim BLEI2 As String
             Dim LAMP As String
-            Dim SS As String
 
             DIE_Form = Str(DEZFORM)
 
@@ -965,11 +945,10 @@ FEHLER:
             BLEI2 = Str(BLEI)
             LAMP = Str(LAMPE)
             DASAMV = Str(AMV)
-            SS = Str(ABR)
             ' These values are the globals as left by the last selection events, not re-read from
             ' the controls; only the name is taken from Text1 again, as DER_NAME. DASWO is a code
             ' from 6 to 11, not the list index.
-            Print(Module1.VVV, DIE_Form & "," & DER_NAME & "," & DIE_TonAn & "," & KOERPER & "," & NEO & "," & FLASCH & "," & DASWO & "," & BLEI2 & "," & LAMP & "," & DASAMV & "," & SS)
+            Print(Module1.VVV, DIE_Form & "," & DER_NAME & "," & DIE_TonAn & "," & KOERPER & "," & NEO & "," & FLASCH & "," & DASWO & "," & BLEI2 & "," & LAMP & "," & DASAMV & "," & DIE_SPRACHE)
 
             FileClose(Module1.VVV)
             ' Shell returns at once without waiting, and this form stays open.
