@@ -197,11 +197,11 @@ Module Module1
 
 
     Public Sub logbuchdatei(ByVal art As Object)
-        Dim SW4 As String
-        Dim P1 As String
-        Dim SW3 As String
-        Dim aaa As String
-        Dim ggg As String
+        Dim minutentext As String
+        Dim restbartext As String
+        Dim punktetext As String
+        Dim bleitext As String
+        Dim datumtext As String
         Dim datumsort As String
         Dim suchname As String
         Dim va As Int32
@@ -244,15 +244,15 @@ Module Module1
                     ' Left-padding with zeros to a fixed width makes text order match numeric
                     ' order, so "45" becomes "045". Right() also keeps only the last digits, so
                     ' 1234 shows as 234.
-                    SW4 = Right("000" & Trim(logsatz.logminuten), 3)
-                    SW3 = Right("000" & Trim(logsatz.logpunkte), 3)
-                    P1 = Right("000" & Trim(logsatz.logfinimeter), 3)
-                    aaa = Right("00" & Trim(logsatz.logblei), 2)
-                    ggg = Trim(logsatz.logdatum)
+                    minutentext = Right("000" & Trim(logsatz.logminuten), 3)
+                    punktetext = Right("000" & Trim(logsatz.logpunkte), 3)
+                    restbartext = Right("000" & Trim(logsatz.logfinimeter), 3)
+                    bleitext = Right("00" & Trim(logsatz.logblei), 2)
+                    datumtext = Trim(logsatz.logdatum)
                     ' Turns a date laid out as dd.mm.yyyy into yyyymmdd for the hidden last
                     ' column, so that plain text order matches date order.
-                    datumsort = Right(ggg, 4) & Mid(ggg, 4, 2) & Left(ggg, 2)
-                    logbuchlisten.MGLListe.Rows.Add(Trim(logsatz.logname), logsatz.logdatum, Trim(logsatz.logwo), Trim(logsatz.loganzug), Trim(logsatz.logflasche), aaa, P1, SW4, SW3, Trim(logsatz.loggefahr1), datumsort)
+                    datumsort = Right(datumtext, 4) & Mid(datumtext, 4, 2) & Left(datumtext, 2)
+                    logbuchlisten.MGLListe.Rows.Add(Trim(logsatz.logname), logsatz.logdatum, Trim(logsatz.logwo), Trim(logsatz.loganzug), Trim(logsatz.logflasche), bleitext, restbartext, minutentext, punktetext, Trim(logsatz.loggefahr1), datumsort)
                     ' The row keeps its whole record for the fields it does not show.
                     logbuchlisten.MGLListe.Rows(logbuchlisten.MGLListe.RowCount - 1).Tag = logsatz
                 Loop While w1 < anzahl
