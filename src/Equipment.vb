@@ -181,16 +181,16 @@ FEHLER:
         structurtextbox(Text1)
         structurtextbox(TextBox2)
 
-        structurcomobox(Combo1)
-        structurcomobox(Combo2)
-        structurcomobox(Combo3)
-        structurcomobox(Combo4)
-        structurcomobox(Combo5)
-        structurcomobox(Combo6)
+        structurcombobox(Combo1)
+        structurcombobox(Combo2)
+        structurcombobox(Combo3)
+        structurcombobox(Combo4)
+        structurcombobox(Combo5)
+        structurcombobox(Combo6)
 
         structurbutton(Abtauchen)
 
-        structurPicturbox(PictureBox1)
+        structurPicturebox(PictureBox1)
         structurlabel(WoInfo)
 
     End Sub

@@ -356,10 +356,10 @@ HERBERT:
     ''' Multiplies font size, position and size by FORMSIZE. Int truncates, so 8.25 pt at 1.2
     ''' becomes 9. Calling it twice on the same control scales it twice.
     ''' </summary>
-    Public Function structurtextbox(ByVal label As TextBox)
+    Public Function structurtextbox(ByVal steuerelement As TextBox)
         ' On any error the remaining steps are skipped without a message.
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Font = New Drawing.Font(.Font.Name, Int(.Font.Size * FORMSIZE), .Font.Style, .Font.Unit)
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
@@ -375,46 +375,46 @@ eredn:
         End With
 eredn:
     End Function
-    Public Function structurbutton(ByVal label As Button)
+    Public Function structurbutton(ByVal steuerelement As Button)
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Font = New Drawing.Font(.Font.Name, Int(.Font.Size * FORMSIZE), .Font.Style, .Font.Unit)
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
         End With
 eredn:
     End Function
-    Public Function structurPicturbox(ByVal label As PictureBox)
+    Public Function structurPicturebox(ByVal steuerelement As PictureBox)
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Font = New Drawing.Font(.Font.Name, Int(.Font.Size * FORMSIZE), .Font.Style, .Font.Unit)
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
         End With
 eredn:
     End Function
-    Public Function structurmasktextbox(ByVal label As MaskedTextBox)
+    Public Function structurmasktextbox(ByVal steuerelement As MaskedTextBox)
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Font = New Drawing.Font(.Font.Name, Int(.Font.Size * FORMSIZE), .Font.Style, .Font.Unit)
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
         End With
 eredn:
     End Function
-    Public Function structurcomobox(ByVal label As ComboBox)
+    Public Function structurcombobox(ByVal steuerelement As ComboBox)
         On Error GoTo eredn
 
-        With label
+        With steuerelement
             .Font = New Drawing.Font(.Font.Name, Int(.Font.Size * FORMSIZE), .Font.Style, .Font.Unit)
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
         End With
 eredn:
     End Function
-    Public Function structurcheckbox(ByVal label As CheckBox)
+    Public Function structurcheckbox(ByVal steuerelement As CheckBox)
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Font = New Drawing.Font(.Font.Name, Int(.Font.Size * FORMSIZE), .Font.Style, .Font.Unit)
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
@@ -425,18 +425,18 @@ eredn:
     ''' <summary>
     ''' Only position and size are scaled here; the font is left unchanged.
     ''' </summary>
-    Public Function structurgruppebox(ByVal label As GroupBox)
+    Public Function structurgroupbox(ByVal steuerelement As GroupBox)
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
 
         End With
 eredn:
     End Function
-    Public Function structurpanel(ByVal label As Panel)
+    Public Function structurpanel(ByVal steuerelement As Panel)
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
 
@@ -446,18 +446,18 @@ eredn:
     ''' <summary>
     ''' The font is not scaled for radio buttons.
     ''' </summary>
-    Public Function structurradio(ByVal label As RadioButton)
+    Public Function structurradio(ByVal steuerelement As RadioButton)
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
 
         End With
 eredn:
     End Function
-    Public Function structurdatagridview(ByVal label As DataGridView)
+    Public Function structurdatagridview(ByVal steuerelement As DataGridView)
         On Error GoTo eredn
-        With label
+        With steuerelement
             .Font = New Drawing.Font(.Font.Name, Int(.Font.Size * FORMSIZE), .Font.Style, .Font.Unit)
             .Location = New System.Drawing.Point(Int(.Location.X * FORMSIZE), Int(.Location.Y * FORMSIZE))
             .Size = New System.Drawing.Point(Int(.Size.Width * FORMSIZE), Int(.Size.Height * FORMSIZE))
