@@ -184,9 +184,7 @@ fehler:
         objCSPP = New RijndaelManaged()
         Dim md5Obj As MD5CryptoServiceProvider
         md5Obj = New MD5CryptoServiceProvider
-        Dim datensatzboxen, PASSWORD As String
-        datensatzboxen = ""
-        Dim X As Integer = 0
+        Dim PASSWORD As String
         PASSWORD = "<ENCRYPTION_PASSWORD>"                                         'Password mit dem verschlüsselt wird
         Dim PasswordByte() As Byte = md5Obj.ComputeHash(System.Text.Encoding.UTF8.GetBytes(PASSWORD))
         md5Obj.Clear()
@@ -224,9 +222,7 @@ fehler:
         Dim blockSize As Integer = 16                                               'Größe
         Dim md5Obj As MD5CryptoServiceProvider
         md5Obj = New MD5CryptoServiceProvider
-        Dim datensatzboxen, PASSWORD As String
-        datensatzboxen = ""
-        Dim X As Integer = 0
+        Dim PASSWORD As String
         PASSWORD = "<ENCRYPTION_PASSWORD>"                                         'Password zum dekodieren
         Dim PasswordByte() As Byte = md5Obj.ComputeHash(System.Text.Encoding.UTF8.GetBytes(PASSWORD))
         md5Obj.Clear()
