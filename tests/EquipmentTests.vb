@@ -9,7 +9,7 @@ Public Class EquipmentTests
     End Function
 
     <Fact>
-    Sub Job6_Ausrüstung_aus_hdini_csv_mit_Auftrieb_aus_dem_Beispiel()
+    Sub Ausrüstung_aus_hdini_csv_mit_Auftrieb_aus_dem_Beispiel()
         NeuerOrdner()
         File.WriteAllText("hdini.csv", "TESTER, 9, 5, 3, 2, 3, 0, 1, 0" & vbCrLf)
         Dim ausrüstung = ÖffneAusrüstung()
@@ -28,7 +28,7 @@ Public Class EquipmentTests
     End Sub
 
     <Fact>
-    Sub Job6_Ohne_Körpergewicht_zählt_nur_das_Blei_und_zieht_nach_unten()
+    Sub Ohne_Körpergewicht_zählt_nur_das_Blei_und_zieht_nach_unten()
         NeuerOrdner()
         Dim ausrüstung = ÖffneAusrüstung()
         ausrüstung.Combo2.SelectedIndex = 8
@@ -40,7 +40,7 @@ Public Class EquipmentTests
     End Sub
 
     <Fact>
-    Sub Job7_Dublonen_des_Namens_und_Qualifikation()
+    Sub Dublonen_des_Namens_und_Qualifikation()
         NeuerOrdner()
         Tauchgang("ANNA", "03.02.2024", 120)
         Tauchgang("BERT", "04.02.2024", 900)
@@ -55,7 +55,7 @@ Public Class EquipmentTests
     End Sub
 
     <Fact>
-    Sub Job7_Punktgrenzen_der_Stufen()
+    Sub Punktgrenzen_der_Stufen()
         NeuerOrdner()
         Dim ausrüstung = ÖffneAusrüstung()
         ausrüstung.Text1.Text = "ANNA"
@@ -70,7 +70,7 @@ Public Class EquipmentTests
     End Sub
 
     <Fact>
-    Sub Job8_Abtauchen_meldet_das_erste_leere_Feld_und_startet_sonst_den_Tauchgang()
+    Sub Abtauchen_meldet_das_erste_leere_Feld_und_startet_sonst_den_Tauchgang()
         NeuerOrdner()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "twani.exe"), "twani.exe")
         Dim ausrüstung = ÖffneAusrüstung()
@@ -95,7 +95,7 @@ Public Class EquipmentTests
     End Sub
 
     <Fact>
-    Sub Job9_INFO_zeigt_das_Tauchgebiet_und_seinen_Rat()
+    Sub INFO_zeigt_das_Tauchgebiet_und_seinen_Rat()
         NeuerOrdner()
         Dim ausrüstung = ÖffneAusrüstung()
         ausrüstung.Combo4.SelectedIndex = 3
@@ -106,7 +106,7 @@ Public Class EquipmentTests
     End Sub
 
     <Fact>
-    Sub Job10_Qualifikation_zeigt_die_vier_Stufen()
+    Sub Qualifikation_zeigt_die_vier_Stufen()
         NeuerOrdner()
         ÖffneAusrüstung().Ausbildungsstand.PerformClick()
         Dim ausbildung = Forms.Ausbildung
@@ -115,7 +115,7 @@ Public Class EquipmentTests
     End Sub
 
     <Fact>
-    Sub Job11_Info_öffnet_das_Infofenster()
+    Sub Info_öffnet_das_Infofenster()
         NeuerOrdner()
         ÖffneAusrüstung().Info.PerformClick()
         Assert.True(Forms.cydeviainfo.Visible)
@@ -123,7 +123,7 @@ Public Class EquipmentTests
     End Sub
 
     <Fact>
-    Sub Job16_Beenden_führt_zum_Startbild_zurück()
+    Sub Beenden_führt_zum_Startbild_zurück()
         NeuerOrdner()
         Dim ausrüstung = ÖffneAusrüstung()
         ausrüstung.Beenden.PerformClick()

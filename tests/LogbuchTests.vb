@@ -15,7 +15,7 @@ Public Class LogbuchTests
     End Function
 
     <Fact>
-    Sub Job12_Logbuch_listet_die_Tauchgänge_mit_Summe()
+    Sub Logbuch_listet_die_Tauchgänge_mit_Summe()
         Dim logbuch = LogbuchÖffnen()
         Assert.True(logbuch.Visible)
         Assert.Equal("ANNA,BERT,CARL", Namen(logbuch.MGLListe))
@@ -26,7 +26,7 @@ Public Class LogbuchTests
     End Sub
 
     <Fact>
-    Sub Job13_Klick_aufs_Datum_sortiert_auf_und_ab()
+    Sub Klick_aufs_Datum_sortiert_auf_und_ab()
         Dim logbuch = LogbuchÖffnen()
         Dim datumsklick As New DataGridViewCellEventArgs(1, 0)
         Auslösen(logbuch.MGLListe, "OnCellContentClick", datumsklick)
@@ -36,7 +36,7 @@ Public Class LogbuchTests
     End Sub
 
     <Fact>
-    Sub Job14_Markierte_Tauchgänge_löschen_schreibt_den_Rest()
+    Sub Markierte_Tauchgänge_löschen_schreibt_den_Rest()
         Dim logbuch = LogbuchÖffnen()
         logbuch.MGLListe.ClearSelection()
         logbuch.MGLListe.Rows(1).Selected = True
@@ -53,7 +53,7 @@ Public Class LogbuchTests
     End Sub
 
     <Fact>
-    Sub Job15_Logbuch_löschen_leert_Liste_und_Datei_für_immer()
+    Sub Logbuch_löschen_leert_Liste_und_Datei_für_immer()
         Dim logbuch = LogbuchÖffnen()
         Antworte(DialogResult.Yes)
         logbuch.Head2.PerformClick()

@@ -6,7 +6,7 @@ Public Class ModulekeyTests
 
     ''' <summary>Ende stores the data files encrypted; the next start brings them back, also after a shorter hdini.csv.</summary>
     <Fact>
-    Sub Job5_Ende_verschlüsselt_und_Start_stellt_die_Dateien_wieder_her()
+    Sub Ende_verschlüsselt_und_Start_stellt_die_Dateien_wieder_her()
         NeuerOrdner()
         File.WriteAllText("benutzer.txt", " 2 " & vbCrLf)
         Tauchgang("ANNA", "03.02.2024", 120)
@@ -30,7 +30,7 @@ Public Class ModulekeyTests
     ''' Ende, and an emptied logbook; at the next start one twin is not Base64.
     ''' </summary>
     <Fact>
-    Sub Job5_Leere_gesperrte_und_kaputte_Dateien_vermischen_nichts()
+    Sub Leere_gesperrte_und_kaputte_Dateien_vermischen_nichts()
         NeuerOrdner()
         File.WriteAllText("hdini.csv", "TAUCHERIN MIT LANGEM NAMEN, 9, 5, 3, 2, 3, 0, 1, 0" & vbCrLf)
         MODULEKEY.BUCHSTABE = "Q"

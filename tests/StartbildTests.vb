@@ -1,7 +1,7 @@
 Public Class StartbildTests
 
     <Fact>
-    Sub Job1_Start_im_leeren_Ordner_als_Demo_und_in_der_Größe_aus_benutzer_txt()
+    Sub Start_im_leeren_Ordner_als_Demo_und_in_der_Größe_aus_benutzer_txt()
         NeuerOrdner()
         Forms.Startbild.Show()
         Assert.Contains("Freeware/Demo", Forms.Startbild.Label1.Text)
@@ -9,7 +9,7 @@ Public Class StartbildTests
         Assert.Equal(New Size(1054, 660), Forms.Startbild.ClientSize)
         Assert.Equal("1", File.ReadAllText("benutzer.txt").Trim())
 
-        ' Job 3: the size a view button wrote is the one the next start opens at.
+        ' The size a view button wrote is the one the next start opens at.
         NeuerOrdner()
         File.WriteAllText("benutzer.txt", "3")
         Forms.Startbild.Show()
@@ -19,7 +19,7 @@ Public Class StartbildTests
     End Sub
 
     <Fact>
-    Sub Job4_Aktivierung_mit_falschem_Code_schreibt_kein_save_twa()
+    Sub Aktivierung_mit_falschem_Code_schreibt_kein_save_twa()
         NeuerOrdner()
         Forms.Startbild.Show()
         Klick(Forms.Startbild.Label1)
@@ -42,7 +42,7 @@ Public Class StartbildTests
     <Theory>
     <InlineData("ABCDEFGHIJKLMNOP")>
     <InlineData("AB")>
-    Sub Job4_Start_mit_ungültigem_save_twa_läuft_als_Demo(code As String)
+    Sub Start_mit_ungültigem_save_twa_läuft_als_Demo(code As String)
         NeuerOrdner()
         LIZVOR = "Max" : LIZNACH = "Mustermann" : AKTIVIERUNGSCODE = code
         aktspeichern(2)
@@ -53,7 +53,7 @@ Public Class StartbildTests
     End Sub
 
     <Fact>
-    Sub Job2_Sprache_gilt_auf_dem_Startbild_und_in_den_nächsten_Fenstern()
+    Sub Sprache_gilt_auf_dem_Startbild_und_in_den_nächsten_Fenstern()
         NeuerOrdner()
         Forms.Startbild.Show()
         Klick(Forms.Startbild.GB)
