@@ -238,10 +238,7 @@ Fehlerbehandlung:
         ' Every case below sets GRÖSSEANZEIGE to 1. So once a size has been applied, each later
         ' call writes the chosen size, hides this form and restarts the application.
         If GRÖSSEANZEIGE = 1 Then
-            VVV = FreeFile()
-            FileOpen(VVV, PFAD1 & "/benutzer.txt", OpenMode.Output)
-            Print(VVV, DEZFORM)
-            FileClose(VVV)
+            ansichtspeichern()
             Me.Hide()
             Application.Restart()
         End If
@@ -280,10 +277,7 @@ Fehlerbehandlung:
         End Select
 
         ' The chosen size is written back on every call, so it is read again at the next start.
-        VVV = FreeFile()
-        FileOpen(VVV, PFAD1 & "/benutzer.txt", OpenMode.Output)
-        Print(VVV, DEZFORM)
-        FileClose(VVV)
+        ansichtspeichern()
 
         Me.SetClientSizeCore(WIDTHVER, HEIGHTVER)       '    anpassen des formular in die position
 
@@ -296,6 +290,13 @@ Fehlerbehandlung:
         Me.Location = New Point(neuLinks, neuOben)
 
         STRUKTURANPASSEN()
+    End Sub
+    ''' <summary>Writes the view size DEZFORM to benutzer.txt, where Load reads it.</summary>
+    Private Sub ansichtspeichern()
+        VVV = FreeFile()
+        FileOpen(VVV, PFAD1 & "/benutzer.txt", OpenMode.Output)
+        Print(VVV, DEZFORM)
+        FileClose(VVV)
     End Sub
     Private Sub Startbild_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
         LOCLEFT = Location.X
